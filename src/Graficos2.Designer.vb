@@ -689,7 +689,7 @@ Partial Class Graficos2
         '
         'GroupBox19
         '
-        Me.GroupBox19.Controls.Add(Me.Label18)
+        Me.GroupBox19.Controls.Add(Me.Label19)
         Me.GroupBox19.Location = New System.Drawing.Point(918, 21)
         Me.GroupBox19.Name = "GroupBox19"
         Me.GroupBox19.Size = New System.Drawing.Size(118, 60)
@@ -708,7 +708,7 @@ Partial Class Graficos2
         '
         'GroupBox20
         '
-        Me.GroupBox20.Controls.Add(Me.Label19)
+        Me.GroupBox20.Controls.Add(Me.Label18)
         Me.GroupBox20.Location = New System.Drawing.Point(1042, 21)
         Me.GroupBox20.Name = "GroupBox20"
         Me.GroupBox20.Size = New System.Drawing.Size(118, 60)

@@ -5,14 +5,15 @@
 Public Class Reiniciar
 
     ''' <summary>
-    ''' Sim: closes the named form and shows its default instance again, which starts afresh.
+    ''' Sim: closes the named form and shows its default instance again, which starts afresh. The
+    ''' form is disposed rather than closed: it is still disabled, and Mono closes no disabled form.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If TextBox1.Text = "Graficos2" Then
-            Graficos2.Close()
+            Graficos2.Dispose()
             Graficos2.Show()
         ElseIf TextBox1.Text = "Graficos3" Then
-            Graficos3.Close()
+            Graficos3.Dispose()
             Graficos3.Show()
         End If
         Me.Close()
