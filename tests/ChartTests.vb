@@ -159,4 +159,37 @@ Public Class ChartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Sub ImprimirPreviewsOnePageThatTheChartDrew()
+        Ui.Run(
+            Sub()
+                For Each form As Form In {App.My.Forms.Graficos2, App.My.Forms.Graficos3}
+                    Draw(form, If(form Is App.My.Forms.Graficos2, "GOIABA", "2015"), "Valor da produção (Mil Reais)")
+                    Dim pages As Printing.PreviewPageInfo() = Nothing
+                    Dim watch As New Timer With {.Interval = 100}
+                    AddHandler watch.Tick,
+                        Sub()
+                            Dim preview = Application.OpenForms.OfType(Of PrintPreviewDialog)().FirstOrDefault()
+                            If preview Is Nothing OrElse Not preview.Visible Then Return
+                            watch.Stop()
+                            Dim controller As New Printing.PreviewPrintController
+                            preview.Document.PrintController = controller
+                            preview.Document.Print()
+                            pages = controller.GetPreviewPageInfo()
+                            preview.Close()
+                        End Sub
+                    watch.Start()
+                    CType(CType(Find(form, "MenuStrip1"), MenuStrip).Items(1), ToolStripMenuItem).PerformClick()
+                    watch.Dispose()
+
+                    Assert.Single(pages)
+                    Using page As New Bitmap(pages(0).Image)
+                        Dim red = From x In Enumerable.Range(0, page.Width \ 4), y In Enumerable.Range(0, page.Height \ 4)
+                                  Where page.GetPixel(x * 4, y * 4).ToArgb() = Color.Red.ToArgb()
+                        Assert.NotEmpty(red)
+                    End Using
+                Next
+            End Sub)
+    End Sub
+
 End Class
