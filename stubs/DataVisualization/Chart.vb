@@ -75,7 +75,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             If Double.IsNaN(yMax) Then yMax = Series.SelectMany(Function(s) s.Points).Select(Function(p) p.YValues(0)).DefaultIfEmpty(0).Max()
             Dim xMax = area.AxisX.Maximum
             If Double.IsNaN(xMax) Then xMax = Series.Select(Function(s) s.Points.Count).DefaultIfEmpty(0).Max() + 1
-            Dim yLabels = Steps(area.AxisY.Interval, yMax).Select(Function(v) v.ToString()).ToList()
+            Dim yValues = Steps(area.AxisY.Interval, yMax).ToList()
+            Dim yLabels = yValues.Select(Function(v) v.ToString()).ToList()
 
             Dim yTitle = g.MeasureString(area.AxisY.Title, area.AxisY.TitleFont)
             Dim xTitle = g.MeasureString(area.AxisX.Title, area.AxisX.TitleFont)
@@ -103,10 +104,9 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 End Using
             End If
             If yMax > 0 Then
-                Using pen As New Pen(Color.Gray, Math.Max(area.AxisY.MajorGrid.LineWidth, 1))
-                    Dim values = Steps(area.AxisY.Interval, yMax).ToList()
-                    For i = 0 To values.Count - 1
-                        Dim y = plot.Bottom - CSng(values(i) / yMax) * plot.Height
+                Using pen As New Pen(Color.Gray, area.AxisY.MajorGrid.LineWidth)
+                    For i = 0 To yValues.Count - 1
+                        Dim y = plot.Bottom - CSng(yValues(i) / yMax) * plot.Height
                         If area.AxisY.MajorGrid.LineWidth > 0 Then g.DrawLine(pen, plot.Left, y, plot.Right, y)
                         g.DrawString(yLabels(i), Font, Brushes.Black, plot.Left - 4 - g.MeasureString(yLabels(i), Font).Width, y - Font.Height / 2.0F)
                     Next
