@@ -14,6 +14,10 @@ Public Class ChartTests
         CType(Find(form, button), Button).PerformClick()
     End Sub
 
+    Private Shared Sub ClickMenu(form As Form, item As String)
+        CType(Find(form, "MenuStrip1"), MenuStrip).Items.OfType(Of ToolStripMenuItem)().Single(Function(menu) menu.Name = item).PerformClick()
+    End Sub
+
     ''' <summary>Chooses as a user does, then Confirmar and Gerar Gráfico.</summary>
     Private Shared Sub Draw(form As Form, combo1 As String, combo2 As String)
         form.Show()
@@ -119,7 +123,7 @@ Public Class ChartTests
                     For Each form As Form In {forms.Graficos2, forms.Graficos3}
                         forms.Principal.Hide()
                         form.Show()
-                        If back = "Button6" Then Click(form, back) Else CType(Find(form, "MenuStrip1"), MenuStrip).Items.OfType(Of ToolStripMenuItem)().Single(Function(item) item.Name = back).PerformClick()
+                        If back = "Button6" Then Click(form, back) Else ClickMenu(form, back)
                         Assert.True(forms.Principal.Visible)
                         Assert.True(form.IsDisposed)
                     Next
@@ -179,7 +183,7 @@ Public Class ChartTests
                             preview.Close()
                         End Sub
                     watch.Start()
-                    CType(CType(Find(form, "MenuStrip1"), MenuStrip).Items(1), ToolStripMenuItem).PerformClick()
+                    ClickMenu(form, "ImprimirToolStripMenuItem")
                     watch.Dispose()
 
                     Assert.Single(pages)
