@@ -15,8 +15,7 @@ Public Class Graficos2
         Button3.Enabled = True
 
         ' This key must match one of the twelve branches below character for character. Typed or
-        ' blank combo text matches none, so the ten boxes keep their earlier contents, yet Button3
-        ' is still enabled.
+        ' blank combo text matches none and loads nothing, so the choice is open again below.
         TextBox11.Text = ComboBox1.Text & " - " & ComboBox2.Text
 
         If TextBox11.Text = "UVA - Área destinada à colheita (Hectares)" Then
@@ -154,6 +153,15 @@ Public Class Graficos2
             TextBox9.Text = Config.TextBox97.Text
             TextBox10.Text = Config.TextBox109.Text
         End If
+        ' Gerar Gráfico needs a number in every box, and labels the chart from the crop and
+        ' measure chosen here, so a choice that loads numbers stays until a new search.
+        If {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10}.All(Function(box) IsNumeric(box.Text)) Then
+            ComboBox1.Enabled = False
+            ComboBox2.Enabled = False
+        Else
+            Button2.Enabled = True
+            Button3.Enabled = False
+        End If
     End Sub
 
     ''' <summary>
@@ -278,8 +286,8 @@ Public Class Graficos2
         Dim CEN As Decimal
         Dim TOT As Decimal
 
-        ' Implicit text-to-Decimal conversion uses the current culture. Empty or non-numeric text
-        ' throws here, before any label is written.
+        ' Implicit text-to-Decimal conversion uses the current culture. Button2 enables Button3 only
+        ' when every box holds a number.
         A1 = (TextBox1.Text)
         A2 = (TextBox2.Text)
         A3 = (TextBox3.Text)
@@ -295,88 +303,87 @@ Public Class Graficos2
         ' Worked example: A1 = 200 and A2 = 250 give 50, then 50 / 200 = 0.25, then 25.00.
         TOT = A2 - A1
         TextBox12.Text = TOT
-        ' A year with value 0 makes this Decimal division throw, and the remaining labels are left
-        ' unchanged.
-        TOT = TOT / A1
+        ' A year with value 0 has no rate of change to the next one: its label shows "-".
+        TOT = If(A1 = 0, 0, TOT / A1)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         ' "N2" formats with the current culture's separators; under pt-BR, 1234.5 becomes
         ' "1.234,50". GerarAcumulado parses this same text back.
         TextBox14.Text = Format(TOT, "N2")
-        Label4.Text = TextBox14.Text
+        Label4.Text = If(A1 = 0, "-", TextBox14.Text)
 
         TOT = A3 - A2
         TextBox12.Text = TOT
-        TOT = TOT / A2
+        TOT = If(A2 = 0, 0, TOT / A2)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
-        Label5.Text = TextBox14.Text
+        Label5.Text = If(A2 = 0, "-", TextBox14.Text)
 
         TOT = A4 - A3
         TextBox12.Text = TOT
-        TOT = TOT / A3
+        TOT = If(A3 = 0, 0, TOT / A3)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
-        Label6.Text = TextBox14.Text
+        Label6.Text = If(A3 = 0, "-", TextBox14.Text)
 
         TOT = A5 - A4
         TextBox12.Text = TOT
-        TOT = TOT / A4
+        TOT = If(A4 = 0, 0, TOT / A4)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
-        Label7.Text = TextBox14.Text
+        Label7.Text = If(A4 = 0, "-", TextBox14.Text)
 
         TOT = A6 - A5
         TextBox12.Text = TOT
-        TOT = TOT / A5
+        TOT = If(A5 = 0, 0, TOT / A5)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
-        Label8.Text = TextBox14.Text
+        Label8.Text = If(A5 = 0, "-", TextBox14.Text)
 
         TOT = A7 - A6
         TextBox12.Text = TOT
-        TOT = TOT / A6
+        TOT = If(A6 = 0, 0, TOT / A6)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
-        Label9.Text = TextBox14.Text
+        Label9.Text = If(A6 = 0, "-", TextBox14.Text)
 
         TOT = A8 - A7
         TextBox12.Text = TOT
-        TOT = TOT / A7
+        TOT = If(A7 = 0, 0, TOT / A7)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
-        Label10.Text = TextBox14.Text
+        Label10.Text = If(A7 = 0, "-", TextBox14.Text)
 
         TOT = A9 - A8
         TextBox12.Text = TOT
-        TOT = TOT / A8
+        TOT = If(A8 = 0, 0, TOT / A8)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
-        Label11.Text = TextBox14.Text
+        Label11.Text = If(A8 = 0, "-", TextBox14.Text)
 
         TOT = A10 - A9
         TextBox12.Text = TOT
-        TOT = TOT / A9
+        TOT = If(A9 = 0, 0, TOT / A9)
         TextBox13.Text = TOT
         TOT = TOT * CEN
         TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
-        Label12.Text = TextBox14.Text
+        Label12.Text = If(A9 = 0, "-", TextBox14.Text)
 
     End Sub
 
@@ -390,6 +397,12 @@ Public Class Graficos2
         Dim B1, Var As Decimal
         Dim T1A, T2A, T3A, T4A, T5A, T6A, T7A, T8A, T9A As Decimal
         Dim TOT As Decimal
+
+        ' A rate that GerarCalculo could not work out leaves none to compound.
+        If {Label4, Label5, Label6, Label7, Label8, Label9, Label10, Label11, Label12}.Any(Function(label) label.Text = "-") Then
+            Label13.Text = "-"
+            Return
+        End If
 
         ' The labels are read before Button3_Click appends "%", so they must still hold bare
         ' numbers at this point. They are the rounded two-decimal rates, so the result compounds

@@ -8,8 +8,8 @@ Public Class Graficos3
         Button2.Enabled = False
         Button3.Enabled = True
         ' The key must match one of the 30 literals below exactly, including the " - " separator.
-        ' If no branch matches (nothing selected, or typed text), TextBox2 to TextBox5 keep their
-        ' earlier contents.
+        ' If no branch matches (nothing selected, or typed text), nothing is loaded and the choice
+        ' is open again below.
         TextBox1.Text = ComboBox2.Text & " - " & ComboBox1.Text
         ' For 2010 the Config boxes run upward from the measure's first box: area 1,4,7,10,
         ' quantity 2,5,8,11, value 3,6,9,12.
@@ -176,6 +176,15 @@ Public Class Graficos3
             TextBox4.Text = Config.TextBox112.Text
             TextBox5.Text = Config.TextBox109.Text
         End If
+        ' The chart needs a number in every box, and takes its titles, colours and units from the
+        ' measure and year chosen here, so a choice that loads numbers stays until a new search.
+        If {TextBox2, TextBox3, TextBox4, TextBox5}.All(Function(box) IsNumeric(box.Text)) Then
+            ComboBox1.Enabled = False
+            ComboBox2.Enabled = False
+        Else
+            Button2.Enabled = True
+            Button3.Enabled = False
+        End If
     End Sub
     ''' <summary>
     ''' Adds a new legend, two titles and a series each time it runs. A second call on the same
@@ -280,8 +289,8 @@ Public Class Graficos3
     End Sub
 
     ''' <summary>
-    ''' Only Button2 enables this button. Titles, colours and units follow ComboBox2 as it is now,
-    ''' while the values and Label3 come from the key stored at the Button2 click.
+    ''' Only Button2 enables this button, and it locks the choice that it loaded, so the titles,
+    ''' colours and units from ComboBox2 agree with the values and with Label3.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Printing and Button5 become available only once a chart exists.

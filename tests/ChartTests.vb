@@ -40,6 +40,7 @@ Public Class ChartTests
                 g.ComboBox1.Text = "UVA"
                 g.ComboBox2.Text = "Área destinada à colheita (Hectares)"
                 g.Button2.PerformClick()
+                Assert.False(g.ComboBox1.Enabled OrElse g.ComboBox2.Enabled)
                 Assert.Equal(UvaArea, {g.TextBox1, g.TextBox2, g.TextBox3, g.TextBox4, g.TextBox5, g.TextBox6, g.TextBox7, g.TextBox8, g.TextBox9, g.TextBox10}.Select(Function(box) box.Text))
                 Assert.True(g.Button3.Enabled)
 
@@ -75,6 +76,8 @@ Public Class ChartTests
                 g.ComboBox1.Text = "2010"
                 g.Button2.PerformClick()
                 Assert.Equal({"188808", "186620", "78570", "25237"}, {g.TextBox2.Text, g.TextBox3.Text, g.TextBox4.Text, g.TextBox5.Text})
+                ' The measure and year stay as loaded, so the chart can't label them as another.
+                Assert.False(g.ComboBox1.Enabled OrElse g.ComboBox2.Enabled)
 
                 g.Button3.PerformClick()
                 Dim series = g.Chart1.Series.Single()
@@ -102,13 +105,28 @@ Public Class ChartTests
     End Sub
 
     <Fact>
-    Sub ConfirmarWithNothingChosenLoadsNothing()
+    Sub Graficos2HasNoRateFromAYearOfZero()
+        Ui.Run(
+            Sub()
+                App.My.Forms.Config.TextBox24.Text = "0"
+                Draw(App.My.Forms.Graficos2, "UVA", "Área destinada à colheita (Hectares)")
+                Dim g = App.My.Forms.Graficos2
+                Assert.Equal((-100D).ToString("N2") & "%", g.Label4.Text)
+                Assert.Equal("-%", g.Label5.Text)
+                Assert.Equal((-0.14D).ToString("N2") & "%", g.Label6.Text)
+                Assert.Equal("-%", g.Label13.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub ConfirmarWithNothingChosenLoadsNothingAndStaysOpen()
         Ui.Run(
             Sub()
                 For Each form As Form In {App.My.Forms.Graficos2, App.My.Forms.Graficos3}
                     form.Show()
                     Click(form, "Button2")
-                    Assert.True(Find(form, "Button3").Enabled)
+                    Assert.False(Find(form, "Button3").Enabled)
+                    Assert.True(Find(form, "Button2").Enabled)
                     Assert.All({"TextBox2", "TextBox3", "TextBox4", "TextBox5"}, Sub(box) Assert.Equal("", Find(form, box).Text))
                 Next
             End Sub)
