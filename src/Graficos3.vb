@@ -1,8 +1,8 @@
 Public Class Graficos3
     ''' <summary>
     ''' Loads the four crop values for the chosen measure and year into TextBox2 to TextBox5, in the
-    ''' order UVA, MANGA, GOIABA, CANA-DE-AÇUCAR. It then hands off to Button3, so the chart is
-    ''' drawn from values captured here.
+    ''' order UVA, MANGA, GOIABA, CANA-DE-AÇUCAR. When all four are numbers it hands off to Button3,
+    ''' so the chart is drawn from values captured here.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Button2.Enabled = False
