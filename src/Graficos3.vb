@@ -198,19 +198,19 @@ Public Class Graficos3
         ' Legends(0) is the legend added just above, since none are created in the designer.
         Chart1.Legends(0).Title = "Legenda"
 
-        Dim vTt As New DataVisualization.Charting.Title
-        vTt.Font = New Font("Arial", 14, FontStyle.Bold)
+        Dim vTitulo As New DataVisualization.Charting.Title
+        vTitulo.Font = New Font("Arial", 14, FontStyle.Bold)
         ' Only the three ComboBox2 items set a colour, maximum or interval. Any other text leaves
         ' the chart defaults in place.
         If ComboBox2.Text = "Área destinada à colheita (Hectares)" Then
-            vTt.ForeColor = Color.DarkGreen
+            vTitulo.ForeColor = Color.DarkGreen
         ElseIf ComboBox2.Text = "Quantidade produzida (Toneladas)" Then
-            vTt.ForeColor = Color.Blue
+            vTitulo.ForeColor = Color.Blue
         ElseIf ComboBox2.Text = "Valor da produção (Mil Reais)" Then
-            vTt.ForeColor = Color.Red
+            vTitulo.ForeColor = Color.Red
         End If
-        vTt.Text = ComboBox2.Text
-        Chart1.Titles.Add(vTt)
+        vTitulo.Text = ComboBox2.Text
+        Chart1.Titles.Add(vTitulo)
 
         Dim SubTitle As New System.Windows.Forms.DataVisualization.Charting.Title
         SubTitle.Font = New Font("Arial", 10, FontStyle.Bold)
