@@ -176,7 +176,7 @@ Public Class Graficos2
         Chart1.Legends.Item(0).Title = "Legenda"
 
         Dim Titulo1 As New Title
-        Titulo1.Font = New Font("Arial", 14, (FontStyle.Bold))
+        Titulo1.Font = New Font("Arial", 14, FontStyle.Bold)
         If ComboBox2.Text = "Área destinada à colheita (Hectares)" Then
             Titulo1.ForeColor = Color.DarkGreen
         ElseIf ComboBox2.Text = "Quantidade produzida (Toneladas)" Then
@@ -189,7 +189,7 @@ Public Class Graficos2
 
 
         Dim Titulo2 As New Title
-        Titulo2.Font = New Font("Arial", 10, (FontStyle.Bold))
+        Titulo2.Font = New Font("Arial", 10, FontStyle.Bold)
         If ComboBox2.Text = "Área destinada à colheita (Hectares)" Then
             Titulo2.ForeColor = Color.DarkGreen
         ElseIf ComboBox2.Text = "Quantidade produzida (Toneladas)" Then
@@ -203,10 +203,10 @@ Public Class Graficos2
 
         With Chart1.ChartAreas.Item("ChartArea1")
             .AxisX.Title = "ANO"
-            .AxisX.TitleFont = New Font("Arial", 7, (FontStyle.Bold))
+            .AxisX.TitleFont = New Font("Arial", 7, FontStyle.Bold)
             .AxisX.TitleForeColor = System.Drawing.Color.Black
             .AxisY.Title = ComboBox2.Text
-            .AxisY.TitleFont = New Font("Arial", 11, (FontStyle.Bold))
+            .AxisY.TitleFont = New Font("Arial", 11, FontStyle.Bold)
             If ComboBox2.Text = "Área destinada à colheita (Hectares)" Then
                 .AxisY.TitleForeColor = System.Drawing.Color.DarkGreen
             ElseIf ComboBox2.Text = "Quantidade produzida (Toneladas)" Then
@@ -288,16 +288,16 @@ Public Class Graficos2
 
         ' Implicit text-to-Decimal conversion uses the current culture. Button2 enables Button3 only
         ' when every box holds a number.
-        A1 = (TextBox1.Text)
-        A2 = (TextBox2.Text)
-        A3 = (TextBox3.Text)
-        A4 = (TextBox4.Text)
-        A5 = (TextBox5.Text)
-        A6 = (TextBox6.Text)
-        A7 = (TextBox7.Text)
-        A8 = (TextBox8.Text)
-        A9 = (TextBox9.Text)
-        A10 = (TextBox10.Text)
+        A1 = TextBox1.Text
+        A2 = TextBox2.Text
+        A3 = TextBox3.Text
+        A4 = TextBox4.Text
+        A5 = TextBox5.Text
+        A6 = TextBox6.Text
+        A7 = TextBox7.Text
+        A8 = TextBox8.Text
+        A9 = TextBox9.Text
+        A10 = TextBox10.Text
         CEN = 100
 
         ' Worked example: A1 = 200 and A2 = 250 give 50, then 50 / 200 = 0.25, then 25.00.
@@ -307,7 +307,6 @@ Public Class Graficos2
         TOT = If(A1 = 0, 0, TOT / A1)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         ' "N2" formats with the current culture's separators; under pt-BR, 1234.5 becomes
         ' "1.234,50". GerarAcumulado parses this same text back.
         TextBox14.Text = Format(TOT, "N2")
@@ -318,7 +317,6 @@ Public Class Graficos2
         TOT = If(A2 = 0, 0, TOT / A2)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
         Label5.Text = If(A2 = 0, "-", TextBox14.Text)
 
@@ -327,7 +325,6 @@ Public Class Graficos2
         TOT = If(A3 = 0, 0, TOT / A3)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
         Label6.Text = If(A3 = 0, "-", TextBox14.Text)
 
@@ -336,7 +333,6 @@ Public Class Graficos2
         TOT = If(A4 = 0, 0, TOT / A4)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
         Label7.Text = If(A4 = 0, "-", TextBox14.Text)
 
@@ -345,7 +341,6 @@ Public Class Graficos2
         TOT = If(A5 = 0, 0, TOT / A5)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
         Label8.Text = If(A5 = 0, "-", TextBox14.Text)
 
@@ -354,7 +349,6 @@ Public Class Graficos2
         TOT = If(A6 = 0, 0, TOT / A6)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
         Label9.Text = If(A6 = 0, "-", TextBox14.Text)
 
@@ -363,7 +357,6 @@ Public Class Graficos2
         TOT = If(A7 = 0, 0, TOT / A7)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
         Label10.Text = If(A7 = 0, "-", TextBox14.Text)
 
@@ -372,7 +365,6 @@ Public Class Graficos2
         TOT = If(A8 = 0, 0, TOT / A8)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
         Label11.Text = If(A8 = 0, "-", TextBox14.Text)
 
@@ -381,7 +373,6 @@ Public Class Graficos2
         TOT = If(A9 = 0, 0, TOT / A9)
         TextBox13.Text = TOT
         TOT = TOT * CEN
-        TextBox14.Text = TOT
         TextBox14.Text = Format(TOT, "N2")
         Label12.Text = If(A9 = 0, "-", TextBox14.Text)
 
@@ -407,15 +398,15 @@ Public Class Graficos2
         ' The labels are read before Button3_Click appends "%", so they must still hold bare
         ' numbers at this point. They are the rounded two-decimal rates, so the result compounds
         ' rounded values.
-        A1 = (Label4.Text)
-        A2 = (Label5.Text)
-        A3 = (Label6.Text)
-        A4 = (Label7.Text)
-        A5 = (Label8.Text)
-        A6 = (Label9.Text)
-        A7 = (Label10.Text)
-        A8 = (Label11.Text)
-        A9 = (Label12.Text)
+        A1 = Label4.Text
+        A2 = Label5.Text
+        A3 = Label6.Text
+        A4 = Label7.Text
+        A5 = Label8.Text
+        A6 = Label9.Text
+        A7 = Label10.Text
+        A8 = Label11.Text
+        A9 = Label12.Text
 
         Var = 100
         B1 = 1
@@ -444,7 +435,6 @@ Public Class Graficos2
         ' rounding, this equals (A10 / A1 - 1) × 100.
         TOT = T1A * T2A * T3A * T4A * T5A * T6A * T7A * T8A * T9A
 
-        TextBox15.Text = (TOT - B1) * Var
         TextBox15.Text = Format((TOT - B1) * Var, "N2")
         Label13.Text = TextBox15.Text
 
