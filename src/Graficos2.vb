@@ -385,7 +385,7 @@ Public Class Graficos2
     Private Sub GerarAcumulado()
         Dim A1, A2, A3, A4, A5, A6, A7, A8, A9 As Decimal
         Dim A1C, A2C, A3C, A4C, A5C, A6C, A7C, A8C, A9C As Decimal
-        Dim B1, Var As Decimal
+        Dim B1, CEN As Decimal
         Dim T1A, T2A, T3A, T4A, T5A, T6A, T7A, T8A, T9A As Decimal
         Dim TOT As Decimal
 
@@ -408,18 +408,18 @@ Public Class Graficos2
         A8 = Label11.Text
         A9 = Label12.Text
 
-        Var = 100
+        CEN = 100
         B1 = 1
 
-        A1C = A1 / Var
-        A2C = A2 / Var
-        A3C = A3 / Var
-        A4C = A4 / Var
-        A5C = A5 / Var
-        A6C = A6 / Var
-        A7C = A7 / Var
-        A8C = A8 / Var
-        A9C = A9 / Var
+        A1C = A1 / CEN
+        A2C = A2 / CEN
+        A3C = A3 / CEN
+        A4C = A4 / CEN
+        A5C = A5 / CEN
+        A6C = A6 / CEN
+        A7C = A7 / CEN
+        A8C = A8 / CEN
+        A9C = A9 / CEN
 
         T1A = A1C + B1
         T2A = A2C + B1
@@ -435,7 +435,7 @@ Public Class Graficos2
         ' rounding, this equals (A10 / A1 - 1) × 100.
         TOT = T1A * T2A * T3A * T4A * T5A * T6A * T7A * T8A * T9A
 
-        TextBox15.Text = Format((TOT - B1) * Var, "N2")
+        TextBox15.Text = Format((TOT - B1) * CEN, "N2")
         Label13.Text = TextBox15.Text
 
     End Sub
